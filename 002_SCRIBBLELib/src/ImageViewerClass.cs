@@ -19,6 +19,155 @@ namespace SCRIBBLELib
     public class ImageViewerClass: _DImageViewer, ImageViewer, _DImageViewerEvents_Event
     {
         
+        // Propiedades
+
+        [DispId(1)]
+        public virtual extern string FileName { [return: MarshalAs(UnmanagedType.BStr)] get; [param: In, MarshalAs(UnmanagedType.BStr)] set; }
+        [DispId(2)]
+        public virtual extern double ViewSize { get; set; }
+        [DispId(3)]
+        public virtual extern short View { get; set; }
+        [DispId(4)]
+        public virtual extern bool Border { get; set; }
+        [DispId(5)]
+        public virtual extern bool HighQuality { get; set; }
+        [DispId(6)]
+        public virtual extern bool OutputGrayScale { get; set; }
+        [DispId(7)]
+        public virtual extern short FileWidth { get; set; }
+        [DispId(8)]
+        public virtual extern short FileHeight { get; set; }
+        [DispId(9)]
+        public virtual extern string CursorFileName { [return: MarshalAs(UnmanagedType.BStr)] get; [param: In, MarshalAs(UnmanagedType.BStr)] set; }
+        [DispId(0xa)]
+        public virtual extern bool ShowCustomCursor { get; set; }
+        [DispId(0xb)]
+        public virtual extern short JPEGQuality { get; set; }
+        [DispId(0xc)]
+        public virtual extern string LicenseKey { [return: MarshalAs(UnmanagedType.BStr)] get; [param: In, MarshalAs(UnmanagedType.BStr)] set; }
+        [DispId(0xd)]
+        public virtual extern TIF_COMPRESSION TIFCompression { get; set; }
+        [DispId(0xe)]
+        public virtual extern string PDFCreator { [return: MarshalAs(UnmanagedType.BStr)] get; [param: In, MarshalAs(UnmanagedType.BStr)] set; }
+        [DispId(0xf)]
+        public virtual extern string PDFAuthor { [return: MarshalAs(UnmanagedType.BStr)] get; [param: In, MarshalAs(UnmanagedType.BStr)] set; }
+        [DispId(0x10)]
+        public virtual extern string PDFProducer { [return: MarshalAs(UnmanagedType.BStr)] get; [param: In, MarshalAs(UnmanagedType.BStr)] set; }
+        [DispId(0x11)]
+        public virtual extern string PDFTitle { [return: MarshalAs(UnmanagedType.BStr)] get; [param: In, MarshalAs(UnmanagedType.BStr)] set; }
+        [DispId(0x12)]
+        public virtual extern string PDFSubject { [return: MarshalAs(UnmanagedType.BStr)] get; [param: In, MarshalAs(UnmanagedType.BStr)] set; }
+        [DispId(0x13)]
+        public virtual extern string PDFKeyword { [return: MarshalAs(UnmanagedType.BStr)] get; [param: In, MarshalAs(UnmanagedType.BStr)] set; }
+        [DispId(0x14)]
+        public virtual extern bool ShowText { get; set; }
+        [DispId(0x15)]
+        public virtual extern uint TextColor { [return: ComAliasName("stdole.OLE_COLOR")] get; [param: ComAliasName("stdole.OLE_COLOR")] set; }
+        [DispId(0x16)]
+        public virtual extern string TextFontName { [return: MarshalAs(UnmanagedType.BStr)] get; [param: In, MarshalAs(UnmanagedType.BStr)] set; }
+        [DispId(0x17)]
+        public virtual extern short TextFontSize { get; set; }
+        [DispId(0x18)]
+        public virtual extern short TextFontStyle { get; set; }
+        [DispId(0x19)]
+        public virtual extern short TextStyle { get; set; }
+        [DispId(0x1a)]
+        public virtual extern bool IsUseExif { get; set; }
+        [DispId(0x1b)]
+        public virtual extern short PrintColCount { get; set; }
+        [DispId(0x1c)]
+        public virtual extern short PrintEndPage { get; set; }
+        [DispId(0x1d)]
+        public virtual extern short PrintHorzAlign { get; set; }
+        [DispId(0x1e)]
+        public virtual extern short PrintMarginX { get; set; }
+        [DispId(0x1f)]
+        public virtual extern short PrintMarginY { get; set; }
+        [DispId(0x20)]
+        public virtual extern bool PrintOutline { get; set; }
+        [DispId(0x21)]
+        public virtual extern short PrintRowCount { get; set; }
+        [DispId(0x22)]
+        public virtual extern short PrintSpaceX { get; set; }
+        [DispId(0x23)]
+        public virtual extern short PrintSpaceY { get; set; }
+        [DispId(0x24)]
+        public virtual extern short PrintStartPage { get; set; }
+        [DispId(0x25)]
+        public virtual extern bool PrintStretch { get; set; }
+        [DispId(0x26)]
+        public virtual extern short PrintVertAlign { get; set; }
+        [DispId(0x27)]
+        public virtual extern bool ShowImage { get; set; }
+        [DispId(0x28)]
+        public virtual extern short TextAlphaValue { get; set; }
+        [DispId(0x29)]
+        public virtual extern MOUSE_TRACKMODE MouseTrackMode { get; set; }
+        [DispId(0x2a)]
+        public virtual extern string GrabScrollCursorFileName { [return: MarshalAs(UnmanagedType.BStr)] get; [param: In, MarshalAs(UnmanagedType.BStr)] set; }
+        [DispId(0x2b)]
+        public virtual extern short Xdpi { get; set; }
+        [DispId(0x2c)]
+        public virtual extern short Ydpi { get; set; }
+        [DispId(0x2d)]
+        public virtual extern short PrintSetQuality { get; set; }
+        [DispId(0x2e)]
+        public virtual extern short PrintSetColor { get; set; }
+        [DispId(0x2f)]
+        public virtual extern short PrintSetOrientation { get; set; }
+        [DispId(0x30)]
+        public virtual extern short PrintSetPaperSize { get; set; }
+        [DispId(0x31)]
+        public virtual extern int PrintSetCustomPaperWidth { get; set; }
+        [DispId(0x32)]
+        public virtual extern int PrintSetCustomPaperHeight { get; set; }
+        [DispId(0x33)]
+        public virtual extern int PrintSetCopies { get; set; }
+        [DispId(0x34)]
+        public virtual extern short PrintSetPaperSource { get; set; }
+        [DispId(0x35)]
+        public virtual extern short PrintSetDuplex { get; set; }
+        [DispId(0x36)]
+        public virtual extern string PrintSetDocumentName { [return: MarshalAs(UnmanagedType.BStr)] get; [param: In, MarshalAs(UnmanagedType.BStr)] set; }
+        [DispId(0x37)]
+        public virtual extern double PrintSetScale { get; set; }
+        [DispId(0x38)]
+        public virtual extern short GIFMaxColor { get; set; }
+        [DispId(0x39)]
+        public virtual extern short GIFQuantizer { get; set; }
+        [DispId(0x3a)]
+        public virtual extern bool GIFErrorDiffusion { get; set; }
+        [DispId(0x3b)]
+        public virtual extern uint GIFTranColor { [return: ComAliasName("stdole.OLE_COLOR")] get; [param: ComAliasName("stdole.OLE_COLOR")] set; }
+        [DispId(0x3c)]
+        public virtual extern string OCRCharFilter { [return: MarshalAs(UnmanagedType.BStr)] get; [param: In, MarshalAs(UnmanagedType.BStr)] set; }
+        [DispId(0x3d)]
+        public virtual extern short OCRRecognizeMode { get; set; }
+        [DispId(0x3e)]
+        public virtual extern string PDFCreatedDate { [return: MarshalAs(UnmanagedType.BStr)] get; [param: In, MarshalAs(UnmanagedType.BStr)] set; }
+        [DispId(0x3f)]
+        public virtual extern bool PDFIsEncrypted { get; set; }
+        [DispId(0x40)]
+        public virtual extern string PDFModifiedDate { [return: MarshalAs(UnmanagedType.BStr)] get; [param: In, MarshalAs(UnmanagedType.BStr)] set; }
+        [DispId(0x41)]
+        public virtual extern double PDFVersion { get; set; }
+        [DispId(0x42)]
+        public virtual extern string PDFOwnerPassword { [return: MarshalAs(UnmanagedType.BStr)] get; [param: In, MarshalAs(UnmanagedType.BStr)] set; }
+        [DispId(0x43)]
+        public virtual extern string PDFUserPassword { [return: MarshalAs(UnmanagedType.BStr)] get; [param: In, MarshalAs(UnmanagedType.BStr)] set; }
+        [DispId(0x44)]
+        public virtual extern short PDFRenderDPIX { get; set; }
+        [DispId(0x45)]
+        public virtual extern short PDFRenderDPIY { get; set; }
+        [DispId(0x46)]
+        public virtual extern bool EnableDropFile { get; set; }
+        [DispId(0x47)]
+        public virtual extern short PDFJPEGQuality { get; set; }
+        [DispId(0x48)]
+        public virtual extern bool PDFUseJPEGCompression { get; set; }
+        [DispId(0x49)]
+        public virtual extern bool RefreshAfterLoadImage { get; set; }
+
         // Métodos
         
         [MethodImpl(MethodImplOptions.PreserveSig | MethodImplOptions.InternalCall)]
@@ -621,5 +770,20 @@ namespace SCRIBBLELib
         [MethodImpl(MethodImplOptions.PreserveSig | MethodImplOptions.InternalCall)]
         [DispId(0x109)]
         public virtual extern bool DocxTIFF2Docx([In] string strSourceImage, [In] string strOutputDocx);
+
+        // Eventos
+
+        public virtual extern event _DImageViewerEvents_ClickEventHandler Click;
+        public virtual extern event _DImageViewerEvents_DblClickEventHandler DblClick;
+        public virtual extern event _DImageViewerEvents_MouseMoveEventHandler MouseMove;
+        public virtual extern event _DImageViewerEvents_MouseDownEventHandler MouseDown;
+        public virtual extern event _DImageViewerEvents_MouseUpEventHandler MouseUp;
+        public virtual extern event _DImageViewerEvents_KeyDownEventHandler KeyDown;
+        public virtual extern event _DImageViewerEvents_KeyUpEventHandler KeyUp;
+        public virtual extern event _DImageViewerEvents_KeyPressEventHandler KeyPress;
+        public virtual extern event _DImageViewerEvents_SelectionRectDrawnEventHandler SelectionRectDrawn;
+        public virtual extern event _DImageViewerEvents_OCRRecognizedEventHandler OCRRecognized;
+        public virtual extern event _DImageViewerEvents_DICOMPlayingEventHandler DICOMPlaying;
+        public virtual extern event _DImageViewerEvents_OCRPDFAEventHandler OCRPDFA;
     }
 }

@@ -13,6 +13,229 @@ namespace SCRIBBLELib
     public interface _DImageViewer
     {
         /// <summary>
+        /// The properties hold DispIds 1 to 73, the numbers AxImageViewer gives them. OLE_COLOR values
+        /// are unsigned ints, as in the methods below.
+        /// </summary>
+        [global::System.Runtime.InteropServices.DispId(1)]
+        string FileName { [return: global::System.Runtime.InteropServices.MarshalAs(global::System.Runtime.InteropServices.UnmanagedType.BStr)] get; [param: global::System.Runtime.InteropServices.MarshalAs(global::System.Runtime.InteropServices.UnmanagedType.BStr)] set; }
+
+        [global::System.Runtime.InteropServices.DispId(2)]
+        double ViewSize { get; set; }
+
+        [global::System.Runtime.InteropServices.DispId(3)]
+        short View { get; set; }
+
+        [global::System.Runtime.InteropServices.DispId(4)]
+        bool Border { get; set; }
+
+        [global::System.Runtime.InteropServices.DispId(5)]
+        bool HighQuality { get; set; }
+
+        [global::System.Runtime.InteropServices.DispId(6)]
+        bool OutputGrayScale { get; set; }
+
+        [global::System.Runtime.InteropServices.DispId(7)]
+        short FileWidth { get; set; }
+
+        [global::System.Runtime.InteropServices.DispId(8)]
+        short FileHeight { get; set; }
+
+        [global::System.Runtime.InteropServices.DispId(9)]
+        string CursorFileName { [return: global::System.Runtime.InteropServices.MarshalAs(global::System.Runtime.InteropServices.UnmanagedType.BStr)] get; [param: global::System.Runtime.InteropServices.MarshalAs(global::System.Runtime.InteropServices.UnmanagedType.BStr)] set; }
+
+        [global::System.Runtime.InteropServices.DispId(10)]
+        bool ShowCustomCursor { get; set; }
+
+        [global::System.Runtime.InteropServices.DispId(11)]
+        short JPEGQuality { get; set; }
+
+        [global::System.Runtime.InteropServices.DispId(12)]
+        string LicenseKey { [return: global::System.Runtime.InteropServices.MarshalAs(global::System.Runtime.InteropServices.UnmanagedType.BStr)] get; [param: global::System.Runtime.InteropServices.MarshalAs(global::System.Runtime.InteropServices.UnmanagedType.BStr)] set; }
+
+        [global::System.Runtime.InteropServices.DispId(13)]
+        TIF_COMPRESSION TIFCompression { get; set; }
+
+        [global::System.Runtime.InteropServices.DispId(14)]
+        string PDFCreator { [return: global::System.Runtime.InteropServices.MarshalAs(global::System.Runtime.InteropServices.UnmanagedType.BStr)] get; [param: global::System.Runtime.InteropServices.MarshalAs(global::System.Runtime.InteropServices.UnmanagedType.BStr)] set; }
+
+        [global::System.Runtime.InteropServices.DispId(15)]
+        string PDFAuthor { [return: global::System.Runtime.InteropServices.MarshalAs(global::System.Runtime.InteropServices.UnmanagedType.BStr)] get; [param: global::System.Runtime.InteropServices.MarshalAs(global::System.Runtime.InteropServices.UnmanagedType.BStr)] set; }
+
+        [global::System.Runtime.InteropServices.DispId(16)]
+        string PDFProducer { [return: global::System.Runtime.InteropServices.MarshalAs(global::System.Runtime.InteropServices.UnmanagedType.BStr)] get; [param: global::System.Runtime.InteropServices.MarshalAs(global::System.Runtime.InteropServices.UnmanagedType.BStr)] set; }
+
+        [global::System.Runtime.InteropServices.DispId(17)]
+        string PDFTitle { [return: global::System.Runtime.InteropServices.MarshalAs(global::System.Runtime.InteropServices.UnmanagedType.BStr)] get; [param: global::System.Runtime.InteropServices.MarshalAs(global::System.Runtime.InteropServices.UnmanagedType.BStr)] set; }
+
+        [global::System.Runtime.InteropServices.DispId(18)]
+        string PDFSubject { [return: global::System.Runtime.InteropServices.MarshalAs(global::System.Runtime.InteropServices.UnmanagedType.BStr)] get; [param: global::System.Runtime.InteropServices.MarshalAs(global::System.Runtime.InteropServices.UnmanagedType.BStr)] set; }
+
+        [global::System.Runtime.InteropServices.DispId(19)]
+        string PDFKeyword { [return: global::System.Runtime.InteropServices.MarshalAs(global::System.Runtime.InteropServices.UnmanagedType.BStr)] get; [param: global::System.Runtime.InteropServices.MarshalAs(global::System.Runtime.InteropServices.UnmanagedType.BStr)] set; }
+
+        [global::System.Runtime.InteropServices.DispId(20)]
+        bool ShowText { get; set; }
+
+        [global::System.Runtime.InteropServices.DispId(21)]
+        uint TextColor { [return: global::System.Runtime.InteropServices.ComAliasName("stdole.OLE_COLOR")] get; [param: global::System.Runtime.InteropServices.ComAliasName("stdole.OLE_COLOR")] set; }
+
+        [global::System.Runtime.InteropServices.DispId(22)]
+        string TextFontName { [return: global::System.Runtime.InteropServices.MarshalAs(global::System.Runtime.InteropServices.UnmanagedType.BStr)] get; [param: global::System.Runtime.InteropServices.MarshalAs(global::System.Runtime.InteropServices.UnmanagedType.BStr)] set; }
+
+        [global::System.Runtime.InteropServices.DispId(23)]
+        short TextFontSize { get; set; }
+
+        [global::System.Runtime.InteropServices.DispId(24)]
+        short TextFontStyle { get; set; }
+
+        [global::System.Runtime.InteropServices.DispId(25)]
+        short TextStyle { get; set; }
+
+        [global::System.Runtime.InteropServices.DispId(26)]
+        bool IsUseExif { get; set; }
+
+        [global::System.Runtime.InteropServices.DispId(27)]
+        short PrintColCount { get; set; }
+
+        [global::System.Runtime.InteropServices.DispId(28)]
+        short PrintEndPage { get; set; }
+
+        [global::System.Runtime.InteropServices.DispId(29)]
+        short PrintHorzAlign { get; set; }
+
+        [global::System.Runtime.InteropServices.DispId(30)]
+        short PrintMarginX { get; set; }
+
+        [global::System.Runtime.InteropServices.DispId(31)]
+        short PrintMarginY { get; set; }
+
+        [global::System.Runtime.InteropServices.DispId(32)]
+        bool PrintOutline { get; set; }
+
+        [global::System.Runtime.InteropServices.DispId(33)]
+        short PrintRowCount { get; set; }
+
+        [global::System.Runtime.InteropServices.DispId(34)]
+        short PrintSpaceX { get; set; }
+
+        [global::System.Runtime.InteropServices.DispId(35)]
+        short PrintSpaceY { get; set; }
+
+        [global::System.Runtime.InteropServices.DispId(36)]
+        short PrintStartPage { get; set; }
+
+        [global::System.Runtime.InteropServices.DispId(37)]
+        bool PrintStretch { get; set; }
+
+        [global::System.Runtime.InteropServices.DispId(38)]
+        short PrintVertAlign { get; set; }
+
+        [global::System.Runtime.InteropServices.DispId(39)]
+        bool ShowImage { get; set; }
+
+        [global::System.Runtime.InteropServices.DispId(40)]
+        short TextAlphaValue { get; set; }
+
+        [global::System.Runtime.InteropServices.DispId(41)]
+        MOUSE_TRACKMODE MouseTrackMode { get; set; }
+
+        [global::System.Runtime.InteropServices.DispId(42)]
+        string GrabScrollCursorFileName { [return: global::System.Runtime.InteropServices.MarshalAs(global::System.Runtime.InteropServices.UnmanagedType.BStr)] get; [param: global::System.Runtime.InteropServices.MarshalAs(global::System.Runtime.InteropServices.UnmanagedType.BStr)] set; }
+
+        [global::System.Runtime.InteropServices.DispId(43)]
+        short Xdpi { get; set; }
+
+        [global::System.Runtime.InteropServices.DispId(44)]
+        short Ydpi { get; set; }
+
+        [global::System.Runtime.InteropServices.DispId(45)]
+        short PrintSetQuality { get; set; }
+
+        [global::System.Runtime.InteropServices.DispId(46)]
+        short PrintSetColor { get; set; }
+
+        [global::System.Runtime.InteropServices.DispId(47)]
+        short PrintSetOrientation { get; set; }
+
+        [global::System.Runtime.InteropServices.DispId(48)]
+        short PrintSetPaperSize { get; set; }
+
+        [global::System.Runtime.InteropServices.DispId(49)]
+        int PrintSetCustomPaperWidth { get; set; }
+
+        [global::System.Runtime.InteropServices.DispId(50)]
+        int PrintSetCustomPaperHeight { get; set; }
+
+        [global::System.Runtime.InteropServices.DispId(51)]
+        int PrintSetCopies { get; set; }
+
+        [global::System.Runtime.InteropServices.DispId(52)]
+        short PrintSetPaperSource { get; set; }
+
+        [global::System.Runtime.InteropServices.DispId(53)]
+        short PrintSetDuplex { get; set; }
+
+        [global::System.Runtime.InteropServices.DispId(54)]
+        string PrintSetDocumentName { [return: global::System.Runtime.InteropServices.MarshalAs(global::System.Runtime.InteropServices.UnmanagedType.BStr)] get; [param: global::System.Runtime.InteropServices.MarshalAs(global::System.Runtime.InteropServices.UnmanagedType.BStr)] set; }
+
+        [global::System.Runtime.InteropServices.DispId(55)]
+        double PrintSetScale { get; set; }
+
+        [global::System.Runtime.InteropServices.DispId(56)]
+        short GIFMaxColor { get; set; }
+
+        [global::System.Runtime.InteropServices.DispId(57)]
+        short GIFQuantizer { get; set; }
+
+        [global::System.Runtime.InteropServices.DispId(58)]
+        bool GIFErrorDiffusion { get; set; }
+
+        [global::System.Runtime.InteropServices.DispId(59)]
+        uint GIFTranColor { [return: global::System.Runtime.InteropServices.ComAliasName("stdole.OLE_COLOR")] get; [param: global::System.Runtime.InteropServices.ComAliasName("stdole.OLE_COLOR")] set; }
+
+        [global::System.Runtime.InteropServices.DispId(60)]
+        string OCRCharFilter { [return: global::System.Runtime.InteropServices.MarshalAs(global::System.Runtime.InteropServices.UnmanagedType.BStr)] get; [param: global::System.Runtime.InteropServices.MarshalAs(global::System.Runtime.InteropServices.UnmanagedType.BStr)] set; }
+
+        [global::System.Runtime.InteropServices.DispId(61)]
+        short OCRRecognizeMode { get; set; }
+
+        [global::System.Runtime.InteropServices.DispId(62)]
+        string PDFCreatedDate { [return: global::System.Runtime.InteropServices.MarshalAs(global::System.Runtime.InteropServices.UnmanagedType.BStr)] get; [param: global::System.Runtime.InteropServices.MarshalAs(global::System.Runtime.InteropServices.UnmanagedType.BStr)] set; }
+
+        [global::System.Runtime.InteropServices.DispId(63)]
+        bool PDFIsEncrypted { get; set; }
+
+        [global::System.Runtime.InteropServices.DispId(64)]
+        string PDFModifiedDate { [return: global::System.Runtime.InteropServices.MarshalAs(global::System.Runtime.InteropServices.UnmanagedType.BStr)] get; [param: global::System.Runtime.InteropServices.MarshalAs(global::System.Runtime.InteropServices.UnmanagedType.BStr)] set; }
+
+        [global::System.Runtime.InteropServices.DispId(65)]
+        double PDFVersion { get; set; }
+
+        [global::System.Runtime.InteropServices.DispId(66)]
+        string PDFOwnerPassword { [return: global::System.Runtime.InteropServices.MarshalAs(global::System.Runtime.InteropServices.UnmanagedType.BStr)] get; [param: global::System.Runtime.InteropServices.MarshalAs(global::System.Runtime.InteropServices.UnmanagedType.BStr)] set; }
+
+        [global::System.Runtime.InteropServices.DispId(67)]
+        string PDFUserPassword { [return: global::System.Runtime.InteropServices.MarshalAs(global::System.Runtime.InteropServices.UnmanagedType.BStr)] get; [param: global::System.Runtime.InteropServices.MarshalAs(global::System.Runtime.InteropServices.UnmanagedType.BStr)] set; }
+
+        [global::System.Runtime.InteropServices.DispId(68)]
+        short PDFRenderDPIX { get; set; }
+
+        [global::System.Runtime.InteropServices.DispId(69)]
+        short PDFRenderDPIY { get; set; }
+
+        [global::System.Runtime.InteropServices.DispId(70)]
+        bool EnableDropFile { get; set; }
+
+        [global::System.Runtime.InteropServices.DispId(71)]
+        short PDFJPEGQuality { get; set; }
+
+        [global::System.Runtime.InteropServices.DispId(72)]
+        bool PDFUseJPEGCompression { get; set; }
+
+        [global::System.Runtime.InteropServices.DispId(73)]
+        bool RefreshAfterLoadImage { get; set; }
+
+        /// <summary>
         /// ComImport members carry no body. InternalCall tells the runtime to supply the call stub,
         /// and that stub forwards to the COM object. Renaming a member is harmless, but changing a
         /// DispId sends the call to a different method on the control, or to none.

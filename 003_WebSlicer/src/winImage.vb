@@ -1,0 +1,6 @@
+''' <summary>
+''' Half of the debug window: the viewer that reads PSD layers, and the open image at 100%.
+''' </summary>
+Public Class winImage
+
+End Class
