@@ -25,15 +25,10 @@ Public Class DuplicateSlice
             ' Clamping to 0 keeps the copy inside the image, but it may then overlap the source.
             If .Y < 0 Then .Y = 0 : MsgBox("Insufficient space above slice. Repositioning and sizing will be required.")
         End With
-        ' The first field gets "_copy" added. The loop drops the last split piece, which is the
-        ' empty one when the details end in "|". If they hold no "|" at all, the copy gets an
-        ' empty string.
+        ' The first field gets "_copy" added; every other field is kept as it is.
         SliceDetailSplit = Split(Form1.SliceDetails(Form1.activeSlice), "|")
         SliceDetailSplit(0) = SliceDetailSplit(0) + "_copy"
-        newSliceDetails = ""
-        For i = 0 To UBound(SliceDetailSplit) - 1
-            newSliceDetails = newSliceDetails & SliceDetailSplit(i) & "|"
-        Next
+        newSliceDetails = Join(SliceDetailSplit, "|")
         Form1.SliceDetails(Form1.sliceCount) = newSliceDetails
         ' The copy is selected before the list refresh and redraw, so it shows as the highlighted
         ' slice.
@@ -56,14 +51,11 @@ Public Class DuplicateSlice
             .Y = .Y + .Height + 1
             ' This clamp leaves the copy's bottom 2 pixels inside the image: for image height 500
             ' and slice height 40, Y becomes 458.
-            If .Y + .Height > Form1.PictureBox1.Image.Height Then .Y = Form1.PictureBox1.Image.Height - .Height - 2 : MsgBox("Insufficient space below slice. Repositioning and sizing will be required.")
+            If .Y + .Height > winImage.PictureBox1.Image.Height Then .Y = winImage.PictureBox1.Image.Height - .Height - 2 : MsgBox("Insufficient space below slice. Repositioning and sizing will be required.")
         End With
         SliceDetailSplit = Split(Form1.SliceDetails(Form1.activeSlice), "|")
         SliceDetailSplit(0) = SliceDetailSplit(0) + "_copy"
-        newSliceDetails = ""
-        For i = 0 To UBound(SliceDetailSplit) - 1
-            newSliceDetails = newSliceDetails & SliceDetailSplit(i) & "|"
-        Next
+        newSliceDetails = Join(SliceDetailSplit, "|")
         Form1.SliceDetails(Form1.sliceCount) = newSliceDetails
         Form1.activeSlice = Form1.sliceCount
         updateSliceList()
@@ -86,10 +78,7 @@ Public Class DuplicateSlice
         End With
         SliceDetailSplit = Split(Form1.SliceDetails(Form1.activeSlice), "|")
         SliceDetailSplit(0) = SliceDetailSplit(0) + "_copy"
-        newSliceDetails = ""
-        For i = 0 To UBound(SliceDetailSplit) - 1
-            newSliceDetails = newSliceDetails & SliceDetailSplit(i) & "|"
-        Next
+        newSliceDetails = Join(SliceDetailSplit, "|")
         Form1.SliceDetails(Form1.sliceCount) = newSliceDetails
         Form1.activeSlice = Form1.sliceCount
         updateSliceList()
@@ -112,10 +101,7 @@ Public Class DuplicateSlice
         End With
         SliceDetailSplit = Split(Form1.SliceDetails(Form1.activeSlice), "|")
         SliceDetailSplit(0) = SliceDetailSplit(0) + "_copy"
-        newSliceDetails = ""
-        For i = 0 To UBound(SliceDetailSplit) - 1
-            newSliceDetails = newSliceDetails & SliceDetailSplit(i) & "|"
-        Next
+        newSliceDetails = Join(SliceDetailSplit, "|")
         Form1.SliceDetails(Form1.sliceCount) = newSliceDetails
         Form1.activeSlice = Form1.sliceCount
         updateSliceList()

@@ -271,7 +271,7 @@ Public Class Form1
                     SliceDetails(sliceCount) = "Slice_" + CStr(sliceCount) + "|PNG 24Bit|100"
                 End If
 
-                StatusStrip1.Text = "Create New Slice - Click and Drag to specify position and size"
+                statActiveRect.Text = "Create New Slice - Click and Drag to specify position and size"
                 activeSlice = sliceCount
                 ' drawNew is cleared so later moves in this drag resize the new slice instead of
                 ' adding more; drawingNew carries the drag until MouseUp.
@@ -283,7 +283,7 @@ Public Class Form1
             If drawingNew = True Then
                 'If drawing new slice, draw rectangle and exit sub
                 SliceAreas(sliceCount) = RectangleFromPoints(m_Start, e.Location)
-                StatusStrip1.Text = "Create New Slice - Click and Drag to specify position and size"
+                statActiveRect.Text = "Create New Slice - Click and Drag to specify position and size"
                 Me.Cursor = Cursors.Cross
                 activeSlice = sliceCount
                 PictureBox1.Invalidate()
@@ -446,7 +446,7 @@ Public Class Form1
 
         If inside = False Then
             ' The status text is cleared only when the pointer is over no hot zone.
-            StatusStrip1.Text = ""
+            statActiveRect.Text = ""
             StatusStrip1.Refresh()
         End If
 
@@ -510,7 +510,7 @@ Public Class Form1
         If FileIO.FileSystem.FileExists(appDataPath & "\ui_layout_15.dnb") = True Then
             DotNetBarManager1.LoadDefinition(appDataPath & "\ui_layout_15.dnb")
         Else
-            DotNetBarManager1.LoadDefinition(apppath & "\ui_layout.dnb")
+            DotNetBarManager1.LoadDefinition(apppath & IO.Path.DirectorySeparatorChar & "ui_layout.dnb")
         End If
 
         wndMagnifier.Text = "Magnifier"

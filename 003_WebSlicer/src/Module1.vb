@@ -340,8 +340,8 @@ Module Module1
     End Sub
 
     Private Function slicePath(ByVal folder As String, ByVal name As String, ByVal ext As String) As String
-        Dim baseDir As String = System.IO.Path.GetFullPath(folder).TrimEnd("\"c) & "\"
-        Dim target As String = System.IO.Path.GetFullPath(folder & "\" & name & ext)
+        Dim baseDir As String = System.IO.Path.GetFullPath(folder).TrimEnd(System.IO.Path.DirectorySeparatorChar) & System.IO.Path.DirectorySeparatorChar
+        Dim target As String = System.IO.Path.GetFullPath(folder & System.IO.Path.DirectorySeparatorChar & name & ext)
         If Not target.StartsWith(baseDir, StringComparison.OrdinalIgnoreCase) Then
             Throw New System.IO.IOException("Slice name does not form a file name inside the export folder: " & name)
         End If
@@ -395,8 +395,25 @@ Module Module1
         Next
     End Function
 
+    ''' <summary>
+    ''' Returns nm, or nm with "_" and the smallest free number added, so that no slice other than the
+    ''' active one has that name.
+    ''' </summary>
     Function verifyName(nm As String) As String
-        Return nm
+        Dim newName As String = nm
+        Dim suffix As Integer = 0
+        Dim taken As Boolean = True
+        Do While taken
+            taken = False
+            For i As Integer = 1 To UBound(Form1.SliceDetails)
+                If i <> Form1.activeSlice AndAlso Split(Form1.SliceDetails(i) & "|", "|")(0) = newName Then taken = True
+            Next
+            If taken Then
+                suffix += 1
+                newName = nm & "_" & suffix
+            End If
+        Loop
+        Return newName
     End Function
 
     Sub updateSliceList()
@@ -520,7 +537,7 @@ Module Module1
         Dim zRect As New Rectangle(locx / zoomFactor - 10, locy / zoomFactor - 10, 20, 20)
 
         G.InterpolationMode = Drawing2D.InterpolationMode.NearestNeighbor
-        G.DrawImage(Form1.PictureBox1.Image, oRect, zRect, GraphicsUnit.Pixel)
+        G.DrawImage(winImage.PictureBox1.Image, oRect, zRect, GraphicsUnit.Pixel)
 
         Dim myPen As New Pen(Color.Cyan)
         If drawRight = -1 Then

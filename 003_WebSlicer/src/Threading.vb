@@ -33,7 +33,7 @@ Module Threading
             If spltValues(1) = "PNG 8Bit" Then
                 Dim quantizer As New OctreeQuantizer(255, 8)
                 Dim bmpOutput As Bitmap = quantizer.Quantize(winSlice.PictureBox1.Image)
-                bmpOutput.Save(Form1.appDataPath & "\temp.png", Imaging.ImageFormat.Gif)
+                bmpOutput.Save(Form1.appDataPath & "\temp.png", Imaging.ImageFormat.Png)
                 Form1.WndSliceProperties1.lblFileSize.Text = "Size: " & FormatNumber(GetFileSize(Form1.appDataPath & "\temp.png") / 1024, 2) & " Kb"
                 newImagePath = Form1.appDataPath & "\temp.png"
             End If

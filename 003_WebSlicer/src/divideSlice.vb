@@ -122,8 +122,8 @@ Public Class DivideSlice
                 ReDim Preserve Form1.SliceDetails(Form1.sliceCount)
                 Form1.SliceAreas(Form1.sliceCount).X = sourceX
                 Form1.SliceAreas(Form1.sliceCount).Y = sourceY
-                Form1.SliceAreas(Form1.sliceCount).Width = destWidth - 1
-                Form1.SliceAreas(Form1.sliceCount).Height = destHeight - 1
+                Form1.SliceAreas(Form1.sliceCount).Width = destWidth
+                Form1.SliceAreas(Form1.sliceCount).Height = destHeight
 
                 'This is the name of the new slice - we need a unique name
                 If preferences.cboDefaultSliceFormat.Text = "Jpeg" Or preferences.cboDefaultSliceFormat.Text = "PNG 8Bit" Or preferences.cboDefaultSliceFormat.Text = "PNG24Bit" Then
@@ -180,8 +180,8 @@ Public Class DivideSlice
 
                     Form1.SliceAreas(Form1.sliceCount).X = TA(0)
                     Form1.SliceAreas(Form1.sliceCount).Y = TA(1)
-                    Form1.SliceAreas(Form1.sliceCount).Width = TA(2)
-                    Form1.SliceAreas(Form1.sliceCount).Height = TA(3)
+                    Form1.SliceAreas(Form1.sliceCount).Width = TA(2) - 1
+                    Form1.SliceAreas(Form1.sliceCount).Height = TA(3) - 1
 
                 End If
 

@@ -17,6 +17,7 @@ namespace DevComponents.DotNetBar
         private int dragIndex;
         private bool dragEdge;
         private Point dragLast;
+        private bool arranging;
 
         public DocumentDockContainer DocumentDockContainer
         {
@@ -59,7 +60,7 @@ namespace DevComponents.DotNetBar
         protected override void OnLayout(LayoutEventArgs e)
         {
             base.OnLayout(e);
-            if (container == null || !container.Shown)
+            if (arranging || container == null || !container.Shown)
                 return;
             Rectangle r = ClientRectangle;
             if (Vertical)
@@ -70,7 +71,9 @@ namespace DevComponents.DotNetBar
                 r.X += Gap;
             else if (Dock == DockStyle.Bottom)
                 r.Y += Gap;
+            arranging = true;
             container.Arrange(r);
+            arranging = false;
         }
 
         protected override void OnMouseDown(MouseEventArgs e)
@@ -95,7 +98,11 @@ namespace DevComponents.DotNetBar
                 Size d = new Size(p.X - dragLast.X, p.Y - dragLast.Y);
                 dragLast = p;
                 if (dragOwner != null)
+                {
+                    arranging = true;
                     dragOwner.MoveGap(dragIndex, dragOwner.Orientation == eOrientation.Horizontal ? d.Width : d.Height);
+                    arranging = false;
+                }
                 else if (Dock == DockStyle.Right)
                     Width -= d.Width;
                 else if (Dock == DockStyle.Left)

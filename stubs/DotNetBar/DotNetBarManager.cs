@@ -60,6 +60,7 @@ namespace DevComponents.DotNetBar
                 root = XDocument.Load(stream).Root;
             foreach (DockSite site in Sites)
             {
+                site.SuspendLayout();
                 foreach (DocumentBarContainer part in site.DocumentDockContainer.BarContainers())
                 {
                     XElement bar = root.Elements("bar").FirstOrDefault(b => (string)b.Attribute("name") == part.Bar.Name);
@@ -69,6 +70,7 @@ namespace DevComponents.DotNetBar
                     part.Height = (int)bar.Attribute("height");
                     part.Bar.Visible = (bool)bar.Attribute("visible");
                 }
+                site.ResumeLayout(false);
                 site.FitToBars();
             }
         }
