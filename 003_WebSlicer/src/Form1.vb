@@ -122,8 +122,9 @@ Public Class Form1
         Dim slicetype As String = ""
 
         For i As Integer = 1 To sliceCount
-            ' Slots still holding an empty Rectangle are skipped.
-            If SliceAreas(i) <> Nothing Then
+            ' Slots still holding an empty Rectangle, or no details yet (a message box shown while a
+            ' slice is being added can let a paint in), are skipped.
+            If SliceAreas(i) <> Nothing And SliceDetails(i) <> Nothing Then
                 If InStr(SliceDetails(i), "|Jpeg|") <> 0 Then
                     sb.Color = Color.FromArgb(65, Color.DarkMagenta)
                     p.Color = Color.FromArgb(200, Color.DarkMagenta)
