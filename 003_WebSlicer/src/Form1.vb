@@ -488,7 +488,12 @@ Public Class Form1
             End If
         Next
 
-        Application.Exit()
+        ' Application.Exit raises this event again. On Windows the nested Exit returns at once; Mono's
+        ' has no such guard and would recurse, so it is called only once here.
+        If Not exitingApp Then
+            exitingApp = True
+            Application.Exit()
+        End If
     End Sub
 
     Private Sub Form1_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
@@ -728,6 +733,7 @@ Public Class Form1
     End Sub
 
     Public layersUpdated As Boolean = False
+    Private exitingApp As Boolean = False
     ''' <summary>
     ''' Set to False by every edit to a slice and checked when the form closes.
     ''' </summary>
