@@ -23,6 +23,8 @@ Public Class gridOptions
                 Form1.sliceCount = Form1.sliceCount + 1
                 ReDim Preserve Form1.SliceAreas(Form1.sliceCount)
                 ReDim Preserve Form1.SliceDetails(Form1.sliceCount)
+                ' The new slice becomes the active one, as a drawn slice does, so verifyName checks every other slice.
+                Form1.activeSlice = Form1.sliceCount
                 ' Stored sizes are one less than the pixel size, as for every slice.
                 Form1.SliceAreas(Form1.sliceCount) = New Rectangle(left, top, imgWidth * (G + 1) \ columns - left - 1, imgHeight * (I + 1) \ rows - top - 1)
                 Form1.SliceDetails(Form1.sliceCount) = verifyName("Slice_" & CStr(Form1.sliceCount)) & "|" & preferences.cboDefaultSliceFormat.Text & "|" & sliceValue
