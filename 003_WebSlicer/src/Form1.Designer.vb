@@ -590,6 +590,7 @@ Partial Class Form1
         '
         'timerSliceState
         '
+        Me.timerSliceState.Enabled = True
         Me.timerSliceState.Interval = 1000
         '
         'FolderBrowserDialog1

@@ -181,6 +181,10 @@ Public Class Form1
             End If
         Next
 
+        sb.Dispose()
+        sb2.Dispose()
+        p.Dispose()
+        fnt.Dispose()
         drawMagnificationWindow(drawRight, drawLeft, drawUp, drawDown, mouseX, mouseY)
 
     End Sub
@@ -460,8 +464,9 @@ Public Class Form1
     Private Sub Form1_FormClosing(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosingEventArgs) Handles Me.FormClosing
         Dim msg As MsgBoxResult
 
-        ' Cancel keeps the form open and Yes saves first. In every other case the layout counts as
-        ' saved afterwards, so the prompt is not shown again if closing is raised once more.
+        ' Cancel keeps the form open and Yes saves first; a save that does not complete keeps it open
+        ' too. Otherwise the layout counts as saved afterwards, so the prompt is not shown again if
+        ' closing is raised once more.
         If saveSate = False Then
             msg = MsgBox("Your Slice Layout is unsaved, do you want to save first?", MsgBoxStyle.YesNoCancel, "Web Slicer")
             If msg = MsgBoxResult.Cancel Then
@@ -470,6 +475,10 @@ Public Class Form1
             End If
             If msg = MsgBoxResult.Yes Then
                 saveSliceLayout()
+                If saveSate = False Then
+                    e.Cancel = True
+                    Exit Sub
+                End If
             End If
             saveSate = True
         End If
@@ -607,7 +616,7 @@ Public Class Form1
     Private Sub Timer1_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles timerSliceState.Tick
         If sliceFilename <> "" Then
             If saveSate = False Then
-                Me.Text = "Web Slicer - " & sliceFilename
+                Me.Text = "Web Slicer - " & sliceFilename & " *"
             Else
                 Me.Text = "Web Slicer - " & sliceFilename
             End If

@@ -36,7 +36,7 @@ Module Module1
 
     Sub saveSettings()
         Dim regkey As Microsoft.Win32.RegistryKey
-        regkey = Microsoft.Win32.Registry.CurrentUser.OpenSubKey("SOFTWARE\GarbeVo\Web Slicer", True)
+        regkey = Microsoft.Win32.Registry.CurrentUser.CreateSubKey("SOFTWARE\GarbeVo\Web Slicer")
 
         regkey.SetValue("FormTop", Form1.Top)
         regkey.SetValue("FormLeft", Form1.Left)
@@ -59,7 +59,8 @@ Module Module1
 
         For i As Integer = Form1.imageProcessor.PSDGetLayerCount() - 1 To 0 Step -1
             If winImage.AxImageViewer1.PSDGetLayerName(i) <> "" Then
-                layerName = winImage.AxImageViewer1.PSDGetLayerName(i)
+                ' Separators in the layer name become "_", so the layer file stays in the temp folder.
+                layerName = winImage.AxImageViewer1.PSDGetLayerName(i).Replace("\", "_").Replace("/", "_")
                 winImage.AxImageViewer1.PSDShowLayerImage(i)
                 winImage.AxImageViewer1.Save(tmppath & i & "-" & layerName, "png")
                 ReDim Preserve tempfiles(UBound(tempfiles) + 1)
@@ -81,6 +82,7 @@ Module Module1
         Dim bmpLayout As Bitmap
 
         bmpLayout = New Bitmap(winImage.PictureBox1.Image.Width, winImage.PictureBox1.Image.Height, Imaging.PixelFormat.Format32bppArgb)
+        Dim oldComposite As Image = winSlice.psdComposite.Image
         winSlice.psdComposite.Image = bmpLayout
         Dim layerCount As Integer = Form1.imageProcessor.PSDGetLayerCount() - 1
 
@@ -94,7 +96,7 @@ Module Module1
 
             If CBool(currentrow.Cells("Visible").Value) = True Then
                 Dim lyrNumber As String = CStr(currentrow.Tag)
-                Dim lyrName As String = Form1.imageProcessor.PSDGetLayerName(lyrNumber) & ".png"
+                Dim lyrName As String = Form1.imageProcessor.PSDGetLayerName(lyrNumber).Replace("\", "_").Replace("/", "_") & ".png"
                 winSlice.psdTemp.Load(tmppath & lyrNumber & "-" & lyrName)
                 winSlice.psdTemp.Update()
                 graphic.DrawImage(winSlice.psdTemp.Image, New Point(CInt(winImage.AxImageViewer1.PSDGetLayerLeft(lyrNumber)), CInt(winImage.AxImageViewer1.PSDGetLayerTop(lyrNumber))))
@@ -104,12 +106,14 @@ Module Module1
         Form1.PictureBox1.Height = winSlice.psdComposite.Image.Height
         Form1.PictureBox1.Width = winSlice.psdComposite.Image.Width
         winImage.PictureBox1.Image = Form1.PictureBox1.Image
+        graphic.Dispose()
+        If Not IsNothing(oldComposite) Then oldComposite.Dispose()
 
     End Sub
 
 
     Sub loadImage()
-        Form1.OpenFileDialog1.ShowDialog()
+        If Form1.OpenFileDialog1.ShowDialog() = DialogResult.Cancel Then Exit Sub
         Dim imgFilename As String = Form1.OpenFileDialog1.FileName
 
         If imgFilename = Nothing Then
@@ -299,6 +303,7 @@ Module Module1
         winSlice.PictureBox1.BackgroundImage = Nothing
 
         layoutGF = winSlice.PictureBox1.CreateGraphics
+        layoutGF.Dispose()
         winSlice.PictureBox1.Image = ImageProcessing.CropBitmap(winImage.PictureBox1.Image, CInt(Form1.SliceAreas(sliceNum).X), CInt(Form1.SliceAreas(sliceNum).Y), CInt(Form1.SliceAreas(sliceNum).Width) + 1, CInt(Form1.SliceAreas(sliceNum).Height) + 1)
 
         If sliceProps(1) = "Jpeg" Then
@@ -310,6 +315,7 @@ Module Module1
             Dim oq As New ImageManipulation.OctreeQuantizer(CInt(CDbl(sliceProps(2)) - 1), 8)
             img = oq.Quantize(winSlice.PictureBox1.Image)
             img.Save(slicePath(exportPath, sliceProps(0), ".gif"), Imaging.ImageFormat.Gif)
+            img.Dispose()
         End If
 
         If sliceProps(1) = "PNG 8Bit" Then
@@ -317,6 +323,7 @@ Module Module1
             Dim oq As New ImageManipulation.OctreeQuantizer(255, 8)
             img = oq.Quantize(winSlice.PictureBox1.Image)
             img.Save(slicePath(exportPath, sliceProps(0), ".png"), Imaging.ImageFormat.Png)
+            img.Dispose()
         End If
 
         If sliceProps(1) = "PNG 24Bit" Then
@@ -522,9 +529,12 @@ Module Module1
 
         G.DrawImage(OriginalImage, zRect, oRect, _
            GraphicsUnit.Pixel)
+        G.Dispose()
+        Dim OldImage As Image = Form1.PictureBox1.Image
         Form1.PictureBox1.Image = Nothing
 
         Form1.PictureBox1.Image = ZoomImage
+        If Not IsNothing(OldImage) AndAlso OldImage IsNot OriginalImage Then OldImage.Dispose()
         Form1.PictureBox1.Width = ZoomImage.Width
         Form1.PictureBox1.Height = ZoomImage.Height
 
@@ -557,8 +567,13 @@ Module Module1
         End If
 
         Dim SelectionPen As Pen = New Pen(System.Drawing.Color.FromArgb(200, Color.Yellow), 1)
+        SelectionPen.Dispose()
+        myPen.Dispose()
+        G.Dispose()
 
+        Dim OldImage As Image = Form1.WndMagnifier1.picMagnified.Image
         Form1.WndMagnifier1.picMagnified.Image = ZoomImage
+        If Not IsNothing(OldImage) Then OldImage.Dispose()
     End Sub
 
     Sub verifySliceLocation(ByVal f As Integer)

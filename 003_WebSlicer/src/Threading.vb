@@ -27,6 +27,7 @@ Module Threading
                 Dim quantizer As New OctreeQuantizer(spltValues(2) - 1, 8)
                 Dim bmpOutput As Bitmap = quantizer.Quantize(winSlice.PictureBox1.Image)
                 bmpOutput.Save(Form1.appDataPath & "\temp.gif", Imaging.ImageFormat.Gif)
+                bmpOutput.Dispose()
                 Form1.WndSliceProperties1.lblFileSize.Text = "Size: " & FormatNumber(GetFileSize(Form1.appDataPath & "\temp.gif") / 1024, 2) & " Kb"
                 newImagePath = Form1.appDataPath & "\temp.gif"
             End If
@@ -34,6 +35,7 @@ Module Threading
                 Dim quantizer As New OctreeQuantizer(255, 8)
                 Dim bmpOutput As Bitmap = quantizer.Quantize(winSlice.PictureBox1.Image)
                 bmpOutput.Save(Form1.appDataPath & "\temp.png", Imaging.ImageFormat.Png)
+                bmpOutput.Dispose()
                 Form1.WndSliceProperties1.lblFileSize.Text = "Size: " & FormatNumber(GetFileSize(Form1.appDataPath & "\temp.png") / 1024, 2) & " Kb"
                 newImagePath = Form1.appDataPath & "\temp.png"
             End If

@@ -160,6 +160,7 @@ Public Class wndSliceLayout
         Dim sliceIdx As Integer
         If lstSlices.SelectedItems.Count < 2 Then
             MsgBox("You must select more than 1 slice", vbExclamation, "Web Slicer")
+            Exit Sub
         End If
         fSel = lstSlices.SelectedItems(0).Text
         sliceIdx = 0
@@ -183,6 +184,7 @@ Public Class wndSliceLayout
         Dim sliceIdx As Integer
         If lstSlices.SelectedItems.Count < 2 Then
             MsgBox("You must select more than 1 slice", vbExclamation, "Web Slicer")
+            Exit Sub
         End If
         fSel = lstSlices.SelectedItems(0).Text
         sliceIdx = 0
@@ -205,6 +207,7 @@ Public Class wndSliceLayout
         Dim sliceIdx As Integer
         If lstSlices.SelectedItems.Count < 2 Then
             MsgBox("You must select more than 1 slice", vbExclamation, "Web Slicer")
+            Exit Sub
         End If
         fSel = lstSlices.SelectedItems(0).Text
         sliceIdx = 0

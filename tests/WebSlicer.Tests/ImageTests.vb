@@ -68,6 +68,30 @@ Public Class ImageTests
     End Sub
 
     <Fact>
+    Public Sub LayeredPsd_LayerNamedWithAPath_KeepsItsLayerFileInTheTempFolder()
+        OpenFreshImage()
+        Dim file As String = Path.Combine(NewFolder(), "path.psd")
+        IO.File.Copy(Path.Combine(BinFolder, "data", "layer-path.psd"), file)
+        Module1.loadImage(file)
+
+        Assert.Equal("../escaped", Main.SuperGridControl1.PrimaryGrid.Rows(0).Cells("Layer Title").Value)
+        Assert.True(IO.File.Exists(Path.Combine(Path.GetTempPath(), "1-.._escaped.png")))
+        Assert.Equal(Color.FromArgb(255, 0, 0).ToArgb(), DirectCast(Main.PictureBox1.Image, Bitmap).GetPixel(3, 3).ToArgb())
+    End Sub
+
+    <Fact>
+    Public Sub OpenImage_DialogCancelled_KeepsTheOpenImage()
+        Dim file As String = OpenFreshImage()
+        Main.OpenFileDialog1.FileName = OpenFreshImage(40, 30)
+        Module1.loadImage(file)
+
+        Answering(DialogResult.Cancel, Sub() Main.btnOpenImage.PerformClick())
+
+        Assert.Equal(file, Main.PictureBox1.Tag)
+        Assert.Equal(New Size(100, 80), Main.PictureBox1.Size)
+    End Sub
+
+    <Fact>
     Public Sub Zoom_InOutAndReset_ScaleThePictureAndLockNewSliceWhileZoomed()
         OpenFreshImage(100, 80)
         Main.mnuZoomIn.PerformClick()

@@ -60,6 +60,22 @@ Public Class LayoutTests
     End Sub
 
     <Fact>
+    Public Sub LayoutPanel_AlignWithNoSliceSelected_OnlyWarns()
+        OpenFreshImage()
+        AddSlice("a|Jpeg|85", 10, 10, 20, 20)
+        SelectOnly()
+        Dim answered As String = Answering(DialogResult.OK,
+            Sub()
+                Main.WndSliceLayout1.btnAlignRight.PerformClick()
+                Main.WndSliceLayout1.btnAlignTop.PerformClick()
+                Main.WndSliceLayout1.btnAlignBottom.PerformClick()
+            End Sub)
+
+        Assert.Equal("Web Slicer;Web Slicer;Web Slicer;", answered)
+        Assert.Equal(New Rectangle(10, 10, 20, 20), Main.SliceAreas(1))
+    End Sub
+
+    <Fact>
     Public Sub LayoutPanel_DraggedRow_MovesDownTheList()
         OpenFreshImage()
         AddSlice("a|Jpeg|85", 0, 0, 9, 9)
@@ -136,6 +152,13 @@ Public Class LayoutTests
         Dim closing As New FormClosingEventArgs(CloseReason.UserClosing, False)
         Dim answered As String = Answering(DialogResult.Cancel, Sub() Raise(Main, "OnFormClosing", closing))
         Assert.Equal("Web Slicer;", answered)
+        Assert.True(closing.Cancel)
+        Assert.False(Main.saveSate)
+
+        ' Yes, then the save dialog cancelled: nothing is saved, so the window stays open.
+        closing = New FormClosingEventArgs(CloseReason.UserClosing, False)
+        answered = Answering(DialogResult.Yes, Sub() Raise(Main, "OnFormClosing", closing))
+        Assert.Equal("Web Slicer;Save slice layout;", answered)
         Assert.True(closing.Cancel)
         Assert.False(Main.saveSate)
     End Sub
