@@ -292,7 +292,7 @@ Public Class Form1
                 Me.Cursor = Cursors.Cross
                 activeSlice = sliceCount
                 PictureBox1.Invalidate()
-                saveSate = False
+                saveState = False
                 ' While a new slice is being drawn, edge and move handling are skipped.
                 Exit Sub
             Else
@@ -331,7 +331,7 @@ Public Class Form1
                     SliceAreas(activeSlice).Height = drawTemp - e.Location.Y
                     SliceAreas(activeSlice).Y = e.Location.Y
                 End If
-                saveSate = False
+                saveState = False
             Else
 
                 If e.Location.X >= ((SliceAreas(activeSlice).X * zoomFactor)) + 5 _
@@ -352,7 +352,7 @@ Public Class Form1
                     If e.Location.Y <= PictureBox1.Height Then
                         SliceAreas(activeSlice).Height = e.Location.Y - SliceAreas(activeSlice).Y
                     End If
-                    saveSate = False
+                    saveState = False
                 Else
                     'drawing right
                     If e.Location.X >= ((SliceAreas(activeSlice).X * zoomFactor) + (SliceAreas(activeSlice).Width * zoomFactor) - 5) _
@@ -373,7 +373,7 @@ Public Class Form1
                         If e.Location.X <= PictureBox1.Width Then
                             SliceAreas(activeSlice).Width = e.Location.X - SliceAreas(activeSlice).X
                         End If
-                        saveSate = False
+                        saveState = False
                     Else
                         'drawing left
                         If e.Location.X >= (SliceAreas(activeSlice).X * zoomFactor) _
@@ -398,7 +398,7 @@ Public Class Form1
                                 SliceAreas(activeSlice).Width = drawTemp - e.Location.X
                                 SliceAreas(activeSlice).X = e.Location.X
                             End If
-                            saveSate = False
+                            saveState = False
                         Else
                             If e.Location.X >= ((SliceAreas(activeSlice).X * zoomFactor) + 5) _
                                 And e.Location.X <= ((SliceAreas(activeSlice).X * zoomFactor) + (SliceAreas(activeSlice).Width * zoomFactor) - 5) _
@@ -440,7 +440,7 @@ Public Class Form1
                                     If SliceAreas(activeSlice).Y > PictureBox1.Height - SliceAreas(activeSlice).Height - 1 Then
                                         SliceAreas(activeSlice).Y = PictureBox1.Height - SliceAreas(activeSlice).Height - 1
                                     End If
-                                    saveSate = False
+                                    saveState = False
                                 End If
                             End If
                         End If
@@ -467,7 +467,7 @@ Public Class Form1
         ' Cancel keeps the form open and Yes saves first; a save that does not complete keeps it open
         ' too. Otherwise the layout counts as saved afterwards, so the prompt is not shown again if
         ' closing is raised once more.
-        If saveSate = False Then
+        If saveState = False Then
             msg = MsgBox("Your Slice Layout is unsaved, do you want to save first?", MsgBoxStyle.YesNoCancel, "Web Slicer")
             If msg = MsgBoxResult.Cancel Then
                 e.Cancel = True
@@ -475,12 +475,12 @@ Public Class Form1
             End If
             If msg = MsgBoxResult.Yes Then
                 saveSliceLayout()
-                If saveSate = False Then
+                If saveState = False Then
                     e.Cancel = True
                     Exit Sub
                 End If
             End If
-            saveSate = True
+            saveState = True
         End If
 
         saveSettings()
@@ -613,9 +613,9 @@ Public Class Form1
         DuplicateSlice.Show()
     End Sub
 
-    Private Sub Timer1_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles timerSliceState.Tick
+    Private Sub timerSliceState_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles timerSliceState.Tick
         If sliceFilename <> "" Then
-            If saveSate = False Then
+            If saveState = False Then
                 Me.Text = "Web Slicer - " & sliceFilename & " *"
             Else
                 Me.Text = "Web Slicer - " & sliceFilename
@@ -746,7 +746,7 @@ Public Class Form1
     ''' <summary>
     ''' Set to False by every edit to a slice and checked when the form closes.
     ''' </summary>
-    Public saveSate As Boolean = True
+    Public saveState As Boolean = True
     Public sb As New System.Text.StringBuilder(256)
     Private LeftSet As Boolean
     Private TopSet As Boolean

@@ -277,7 +277,7 @@ Module Module1
         Next
 
         writer.Close()
-        Form1.saveSate = True
+        Form1.saveState = True
     End Sub
 
     Sub exportSlices(Optional ByVal sliceNum As Integer = 0, Optional ByVal exportPath As String = "", Optional ByVal recursive As Integer = 0)
@@ -367,20 +367,20 @@ Module Module1
                 .cboSliceType.Text = sliceProps(1)
 
                 If sliceProps(1) = "PNG 24Bit" Then
-                    .numSliceCompression.Text = 100
-                    .numSliceCompression.Enabled = False
+                    .cboSliceCompression.Text = 100
+                    .cboSliceCompression.Enabled = False
                 End If
 
                 If sliceProps(1) = "Jpeg" Then
                     If sliceProps(2) = "" Then sliceProps(2) = preferences.cboDefaultJpegCompression.Text
-                    .numSliceCompression.Text = sliceProps(2)
-                    .numSliceCompression.Enabled = True
+                    .cboSliceCompression.Text = sliceProps(2)
+                    .cboSliceCompression.Enabled = True
                 End If
 
                 If sliceProps(1) = "GIF" Then
                     If sliceProps(2) = "" Then sliceProps(2) = preferences.cboDefaultGIFColors.Text
-                    .numSliceCompression.Text = sliceProps(2)
-                    .numSliceCompression.Enabled = True
+                    .cboSliceCompression.Text = sliceProps(2)
+                    .cboSliceCompression.Enabled = True
                 End If
 
                 .numSliceX.Value = Math.Max(Form1.SliceAreas(slc).X, 0)
@@ -486,20 +486,20 @@ Module Module1
     End Sub
 
     Sub setCompression(ByVal ftype As String)
-        Form1.WndSliceProperties1.numSliceCompression.Items.Clear()
+        Form1.WndSliceProperties1.cboSliceCompression.Items.Clear()
 
         If ftype = "jpeg" Then
             For x As Integer = 100 To 1 Step -1
-                Form1.WndSliceProperties1.numSliceCompression.Items.Add(CStr(x))
+                Form1.WndSliceProperties1.cboSliceCompression.Items.Add(CStr(x))
             Next
         End If
 
         If ftype = "gif" Then
-            Form1.WndSliceProperties1.numSliceCompression.Items.Add("16")
-            Form1.WndSliceProperties1.numSliceCompression.Items.Add("32")
-            Form1.WndSliceProperties1.numSliceCompression.Items.Add("64")
-            Form1.WndSliceProperties1.numSliceCompression.Items.Add("128")
-            Form1.WndSliceProperties1.numSliceCompression.Items.Add("256")
+            Form1.WndSliceProperties1.cboSliceCompression.Items.Add("16")
+            Form1.WndSliceProperties1.cboSliceCompression.Items.Add("32")
+            Form1.WndSliceProperties1.cboSliceCompression.Items.Add("64")
+            Form1.WndSliceProperties1.cboSliceCompression.Items.Add("128")
+            Form1.WndSliceProperties1.cboSliceCompression.Items.Add("256")
         End If
     End Sub
     Sub ZoomImage(ByVal Image As Image, ByVal ZoomFactor As Double)

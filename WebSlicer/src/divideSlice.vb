@@ -59,10 +59,10 @@ Public Class DivideSlice
         Dim columns As Integer
         Dim sliceName As String
         Dim prefix() As String
-        Dim T As Integer
-        Dim P() As String
-        Dim TA() As String
-        Dim D As String
+        Dim sliceLoop As Integer
+        Dim lineDetails() As String
+        Dim parts() As String
+        Dim sliceInfo As String
 
         ' Decimal division rounded into an Integer; for example 100 / 3 - 1 = 32.33 gives 32, and
         ' each step below then moves 33 pixels.
@@ -166,22 +166,22 @@ Public Class DivideSlice
             ' 0 means no selection, which makes this tool exit early.
             Form1.activeSlice = 0
 
-            For T = 0 To Form1.WndSliceLayout1.lstSlices.Items.Count - 1
+            For sliceLoop = 0 To Form1.WndSliceLayout1.lstSlices.Items.Count - 1
                 ' Tags hold "…¬details#SliceParams#X|Y|W|H"; items with blank details are skipped.
-                TA = Split(Form1.WndSliceLayout1.lstSlices.Items(T).Tag, "¬")
-                D = TA(1)
-                If Trim(D) <> "" Then
-                    P = Split(D, "#SliceParams#")
+                parts = Split(Form1.WndSliceLayout1.lstSlices.Items(sliceLoop).Tag, "¬")
+                sliceInfo = parts(1)
+                If Trim(sliceInfo) <> "" Then
+                    lineDetails = Split(sliceInfo, "#SliceParams#")
                     Form1.sliceCount = Form1.sliceCount + 1
                     ReDim Preserve Form1.SliceAreas(Form1.sliceCount)
                     ReDim Preserve Form1.SliceDetails(Form1.sliceCount)
-                    Form1.SliceDetails(Form1.sliceCount) = P(0)
-                    TA = Split(P(1), "|")
+                    Form1.SliceDetails(Form1.sliceCount) = lineDetails(0)
+                    parts = Split(lineDetails(1), "|")
 
-                    Form1.SliceAreas(Form1.sliceCount).X = TA(0)
-                    Form1.SliceAreas(Form1.sliceCount).Y = TA(1)
-                    Form1.SliceAreas(Form1.sliceCount).Width = TA(2) - 1
-                    Form1.SliceAreas(Form1.sliceCount).Height = TA(3) - 1
+                    Form1.SliceAreas(Form1.sliceCount).X = parts(0)
+                    Form1.SliceAreas(Form1.sliceCount).Y = parts(1)
+                    Form1.SliceAreas(Form1.sliceCount).Width = parts(2) - 1
+                    Form1.SliceAreas(Form1.sliceCount).Height = parts(3) - 1
 
                 End If
 

@@ -33,7 +33,7 @@ Public Class gridOptions
 
         updateSliceList()
         Form1.PictureBox1.Invalidate()
-        Form1.saveSate = False
+        Form1.saveState = False
         Me.Close()
     End Sub
 End Class

@@ -100,7 +100,7 @@ Public Class wndSliceLayout
                 'Load up all the slices again
                 Dim sliceLoop As Integer
                 Dim sliceInfo As String
-                Dim garbage() As String
+                Dim lineDetails() As String
                 Dim sliceParts() As String
                 Dim tagDetails() As String
                 For sliceLoop = 0 To lstSlices.Items.Count - 1
@@ -110,12 +110,12 @@ Public Class wndSliceLayout
                     If Trim(sliceInfo) <> "" Then
                         ' The detail text comes before #SliceParams#, and X|Y|Width|Height comes
                         ' after it.
-                        garbage = Split(sliceInfo, "#SliceParams#")
+                        lineDetails = Split(sliceInfo, "#SliceParams#")
                         Form1.sliceCount = Form1.sliceCount + 1
                         ReDim Preserve Form1.SliceAreas(Form1.sliceCount)
                         ReDim Preserve Form1.SliceDetails(Form1.sliceCount)
-                        Form1.SliceDetails(Form1.sliceCount) = garbage(0)
-                        sliceParts = Split(garbage(1), "|")
+                        Form1.SliceDetails(Form1.sliceCount) = lineDetails(0)
+                        sliceParts = Split(lineDetails(1), "|")
                         Form1.SliceAreas(Form1.sliceCount).X = sliceParts(0)
                         Form1.SliceAreas(Form1.sliceCount).Y = sliceParts(1)
                         ' The stored size is one less than the Tag value, so a width of 100

@@ -36,7 +36,7 @@ Partial Class wndSliceProperties
         Me.numSliceWidth = New System.Windows.Forms.NumericUpDown()
         Me.cboSliceType = New System.Windows.Forms.ComboBox()
         Me.lblCompressLevel = New System.Windows.Forms.Label()
-        Me.numSliceCompression = New System.Windows.Forms.ComboBox()
+        Me.cboSliceCompression = New System.Windows.Forms.ComboBox()
         Me.lblFileSize = New System.Windows.Forms.Label()
         Me.LinkLabel1 = New System.Windows.Forms.LinkLabel()
         Me.TableLayoutPanel1.SuspendLayout()
@@ -62,7 +62,7 @@ Partial Class wndSliceProperties
         Me.TableLayoutPanel1.Controls.Add(Me.numSliceHeight, 3, 2)
         Me.TableLayoutPanel1.Controls.Add(Me.cboSliceType, 0, 4)
         Me.TableLayoutPanel1.Controls.Add(Me.lblCompressLevel, 2, 3)
-        Me.TableLayoutPanel1.Controls.Add(Me.numSliceCompression, 2, 4)
+        Me.TableLayoutPanel1.Controls.Add(Me.cboSliceCompression, 2, 4)
         Me.TableLayoutPanel1.Controls.Add(Me.lblFileSize, 0, 5)
         Me.TableLayoutPanel1.Controls.Add(Me.LinkLabel1, 2, 5)
         Me.TableLayoutPanel1.Controls.Add(Me.Label3, 0, 2)
@@ -214,16 +214,16 @@ Partial Class wndSliceProperties
         Me.lblCompressLevel.TabIndex = 11
         Me.lblCompressLevel.Text = "Jpeg Compression:"
         '
-        'numSliceCompression
+        'cboSliceCompression
         '
-        Me.TableLayoutPanel1.SetColumnSpan(Me.numSliceCompression, 2)
-        Me.numSliceCompression.Dock = System.Windows.Forms.DockStyle.Top
-        Me.numSliceCompression.FormatString = "###"
-        Me.numSliceCompression.FormattingEnabled = True
-        Me.numSliceCompression.Location = New System.Drawing.Point(99, 99)
-        Me.numSliceCompression.Name = "numSliceCompression"
-        Me.numSliceCompression.Size = New System.Drawing.Size(101, 21)
-        Me.numSliceCompression.TabIndex = 16
+        Me.TableLayoutPanel1.SetColumnSpan(Me.cboSliceCompression, 2)
+        Me.cboSliceCompression.Dock = System.Windows.Forms.DockStyle.Top
+        Me.cboSliceCompression.FormatString = "###"
+        Me.cboSliceCompression.FormattingEnabled = True
+        Me.cboSliceCompression.Location = New System.Drawing.Point(99, 99)
+        Me.cboSliceCompression.Name = "cboSliceCompression"
+        Me.cboSliceCompression.Size = New System.Drawing.Size(101, 21)
+        Me.cboSliceCompression.TabIndex = 16
         '
         'lblFileSize
         '
@@ -281,7 +281,7 @@ Partial Class wndSliceProperties
     Friend WithEvents lblCompressLevel As System.Windows.Forms.Label
     Public WithEvents numSliceWidth As System.Windows.Forms.NumericUpDown
     Friend WithEvents lblFileSize As System.Windows.Forms.Label
-    Friend WithEvents numSliceCompression As System.Windows.Forms.ComboBox
+    Friend WithEvents cboSliceCompression As System.Windows.Forms.ComboBox
     Friend WithEvents LinkLabel1 As System.Windows.Forms.LinkLabel
 
 End Class

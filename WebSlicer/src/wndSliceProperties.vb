@@ -32,7 +32,7 @@ Public Class wndSliceProperties
             updateProperties(Form1.activeSlice)
             updateSliceList()
             Form1.PictureBox1.Invalidate()
-            Form1.saveSate = False
+            Form1.saveState = False
 
         End If
 
@@ -50,7 +50,7 @@ Public Class wndSliceProperties
                 verifySliceLocation(Form1.activeSlice)
                 updateProperties(Form1.activeSlice)
                 Form1.PictureBox1.Invalidate()
-                Form1.saveSate = False
+                Form1.saveState = False
                 updateSliceList()
             End If
         Catch
@@ -68,7 +68,7 @@ Public Class wndSliceProperties
                 verifySliceLocation(Form1.activeSlice)
                 updateProperties(Form1.activeSlice)
                 Form1.PictureBox1.Invalidate()
-                Form1.saveSate = False
+                Form1.saveState = False
                 updateSliceList()
 
             End If
@@ -88,7 +88,7 @@ Public Class wndSliceProperties
                 verifySliceLocation(Form1.activeSlice)
                 updateProperties(Form1.activeSlice)
                 Form1.PictureBox1.Invalidate()
-                Form1.saveSate = False
+                Form1.saveState = False
                 updateSliceList()
 
             End If
@@ -109,7 +109,7 @@ Public Class wndSliceProperties
                 verifySliceLocation(Form1.activeSlice)
                 updateProperties(Form1.activeSlice)
                 Form1.PictureBox1.Invalidate()
-                Form1.saveSate = False
+                Form1.saveState = False
                 updateSliceList()
 
             End If
@@ -138,26 +138,26 @@ Public Class wndSliceProperties
 
             updateProperties(Form1.activeSlice)
             Form1.PictureBox1.Invalidate()
-            Form1.saveSate = False
+            Form1.saveState = False
             ' Compression starts disabled and only Jpeg and GIF turn it back on, so the PNG types
             ' leave it disabled.
-            numSliceCompression.Enabled = False
+            cboSliceCompression.Enabled = False
 
 
             ' For Jpeg, field 2 holds a compression level. For GIF, the same field holds a colour
             ' count.
             If cboSliceType.Text = "Jpeg" Then
-                numSliceCompression.Enabled = True
+                cboSliceCompression.Enabled = True
                 lblCompressLevel.Text = "Jpeg Compression:"
-                numSliceCompression.Text = preferences.cboDefaultJpegCompression.Text
+                cboSliceCompression.Text = preferences.cboDefaultJpegCompression.Text
                 setCompression("jpeg")
 
             End If
 
             If cboSliceType.Text = "GIF" Then
-                numSliceCompression.Enabled = True
+                cboSliceCompression.Enabled = True
                 lblCompressLevel.Text = "GIF Max Colours:"
-                numSliceCompression.Text = preferences.cboDefaultGIFColors.Text
+                cboSliceCompression.Text = preferences.cboDefaultGIFColors.Text
                 setCompression("gif")
             End If
 
@@ -171,13 +171,13 @@ Public Class wndSliceProperties
 
     End Sub
 
-    Private Sub numSliceCompression_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles numSliceCompression.SelectedIndexChanged
+    Private Sub numSliceCompression_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cboSliceCompression.SelectedIndexChanged
         Try
-            If Form1.activeSlice <> 0 AndAlso Me.numSliceCompression.Text <> "" Then
+            If Form1.activeSlice <> 0 AndAlso Me.cboSliceCompression.Text <> "" Then
                 Dim tmpSplit As String() = Split(Form1.SliceDetails(Form1.activeSlice), "|")
                 ' CInt throws on text that is not a whole number. The Catch then drops the edit
                 ' before the record is written, so field 2 keeps its old value.
-                tmpSplit(2) = CInt(Me.numSliceCompression.Text)
+                tmpSplit(2) = CInt(Me.cboSliceCompression.Text)
 
                 Dim tmpItemText As String = ""
                 For i As Integer = 0 To UBound(tmpSplit)
@@ -190,14 +190,14 @@ Public Class wndSliceProperties
                 updateProperties(Form1.activeSlice)
 
                 Form1.PictureBox1.Invalidate()
-                Form1.saveSate = False
+                Form1.saveState = False
             End If
         Catch
         End Try
 
     End Sub
 
-    Private Sub numSliceCompression_SelectedValueChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles numSliceCompression.SelectedValueChanged
+    Private Sub numSliceCompression_SelectedValueChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cboSliceCompression.SelectedValueChanged
 
     End Sub
 
@@ -205,12 +205,12 @@ Public Class wndSliceProperties
     ''' TextUpdate fires while the user types, and SelectedIndexChanged fires when an item is picked
     ''' from the list. Both write field 2 the same way.
     ''' </summary>
-    Private Sub numSliceCompression_TextUpdate(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles numSliceCompression.TextUpdate
+    Private Sub numSliceCompression_TextUpdate(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cboSliceCompression.TextUpdate
         Try
-            If Form1.activeSlice <> 0 AndAlso Me.numSliceCompression.Text <> "" Then
+            If Form1.activeSlice <> 0 AndAlso Me.cboSliceCompression.Text <> "" Then
 
                 Dim tmpSplit As String() = Split(Form1.SliceDetails(Form1.activeSlice), "|")
-                tmpSplit(2) = CInt(Me.numSliceCompression.Text)
+                tmpSplit(2) = CInt(Me.cboSliceCompression.Text)
 
                 Dim tmpItemText As String
                 tmpItemText = ""
@@ -226,7 +226,7 @@ Public Class wndSliceProperties
 
                 Form1.PictureBox1.Invalidate()
 
-                Form1.saveSate = False
+                Form1.saveState = False
             End If
         Catch
 

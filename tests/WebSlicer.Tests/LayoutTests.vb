@@ -116,11 +116,11 @@ Public Class LayoutTests
         OpenFreshImage()
         AddSlice("top|Jpeg|70", 0, 0, 99, 19)
         AddSlice("side|GIF|32", 5, 20, 29, 59)
-        Main.saveSate = False
+        Main.saveState = False
         Module1.sliceFilename = Path.Combine(NewFolder(), "page.slice")
         Module1.saveSliceLayout()
 
-        Assert.True(Main.saveSate)
+        Assert.True(Main.saveState)
         Assert.Equal({"top|Jpeg|70#SliceParams#0|0|99|19", "side|GIF|32#SliceParams#5|20|29|59"}, IO.File.ReadAllLines(Module1.sliceFilename))
         Dim file As String = Module1.sliceFilename
         Module1.ClearAllSlices(1)
@@ -153,13 +153,13 @@ Public Class LayoutTests
         Dim answered As String = Answering(DialogResult.Cancel, Sub() Raise(Main, "OnFormClosing", closing))
         Assert.Equal("Web Slicer;", answered)
         Assert.True(closing.Cancel)
-        Assert.False(Main.saveSate)
+        Assert.False(Main.saveState)
 
         ' Yes, then the save dialog cancelled: nothing is saved, so the window stays open.
         closing = New FormClosingEventArgs(CloseReason.UserClosing, False)
         answered = Answering(DialogResult.Yes, Sub() Raise(Main, "OnFormClosing", closing))
         Assert.Equal("Web Slicer;Save slice layout;", answered)
         Assert.True(closing.Cancel)
-        Assert.False(Main.saveSate)
+        Assert.False(Main.saveState)
     End Sub
 End Class

@@ -14,7 +14,7 @@ Public Class SliceTests
         Assert.Equal("Slice_1", Main.WndSliceLayout1.lstSlices.Items(0).Text)
         Assert.Equal(CheckState.Checked, Main.btnPointer.CheckState)
         Assert.False(Main.drawNew)
-        Assert.False(Main.saveSate)
+        Assert.False(Main.saveState)
     End Sub
 
     <Fact>
@@ -63,7 +63,7 @@ Public Class SliceTests
             .numSliceY.Value = 25
             .numSliceWidth.Value = 30
             .numSliceHeight.Value = 20
-            .numSliceCompression.SelectedItem = "50"
+            .cboSliceCompression.SelectedItem = "50"
             Assert.Equal(New Rectangle(20, 25, 29, 19), Main.SliceAreas(2))
             Assert.Equal("menu|Jpeg|50|", Main.SliceDetails(2))
             .cboSliceType.SelectedItem = "PNG 24Bit"
@@ -160,6 +160,6 @@ Public Class SliceTests
         Assert.Equal(New Rectangle(66, 40, 33, 39), Main.SliceAreas(7))
         Assert.Equal("Slice_2_1|Jpeg|85", Main.SliceDetails(2))
         Assert.Equal(7, Main.SliceDetails.Skip(1).Select(Function(d) d.Split("|"c)(0)).Distinct().Count())
-        Assert.False(Main.saveSate)
+        Assert.False(Main.saveState)
     End Sub
 End Class

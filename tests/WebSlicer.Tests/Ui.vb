@@ -62,7 +62,7 @@ Module Ui
         Module1.zoomFactor = 1
         Main.btnNewSlice.Enabled = True
         Main.btnPointer.PerformClick()
-        Main.saveSate = True
+        Main.saveState = True
         Main.SliceMouseDown = False
         Forms.preferences.cboDefaultSliceFormat.Text = "Jpeg"
         Forms.preferences.cboDefaultJpegCompression.Text = "85"
