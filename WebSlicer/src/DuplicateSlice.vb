@@ -9,7 +9,6 @@ Public Class DuplicateSlice
 
     Private Sub btnAbove_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnAbove.Click
         Dim SliceDetailSplit() As String
-        Dim newSliceDetails As String
         ' The count is raised first and both arrays are grown to it as their upper bound. The copy
         ' goes in the new last index while activeSlice still points at the source.
         Form1.sliceCount = Form1.sliceCount + 1
@@ -28,8 +27,7 @@ Public Class DuplicateSlice
         ' The first field gets "_copy" added; every other field is kept as it is.
         SliceDetailSplit = Split(Form1.SliceDetails(Form1.activeSlice), "|")
         SliceDetailSplit(0) = SliceDetailSplit(0) + "_copy"
-        newSliceDetails = Join(SliceDetailSplit, "|")
-        Form1.SliceDetails(Form1.sliceCount) = newSliceDetails
+        Form1.SliceDetails(Form1.sliceCount) = Join(SliceDetailSplit, "|")
         ' The copy is selected before the list refresh and redraw, so it shows as the highlighted
         ' slice.
         Form1.activeSlice = Form1.sliceCount
@@ -39,7 +37,6 @@ Public Class DuplicateSlice
 
     Private Sub btnBelow_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnBelow.Click
         Dim SliceDetailSplit() As String
-        Dim newSliceDetails As String
         Form1.sliceCount = Form1.sliceCount + 1
         ReDim Preserve Form1.SliceAreas(Form1.sliceCount)
         ReDim Preserve Form1.SliceDetails(Form1.sliceCount)
@@ -55,8 +52,7 @@ Public Class DuplicateSlice
         End With
         SliceDetailSplit = Split(Form1.SliceDetails(Form1.activeSlice), "|")
         SliceDetailSplit(0) = SliceDetailSplit(0) + "_copy"
-        newSliceDetails = Join(SliceDetailSplit, "|")
-        Form1.SliceDetails(Form1.sliceCount) = newSliceDetails
+        Form1.SliceDetails(Form1.sliceCount) = Join(SliceDetailSplit, "|")
         Form1.activeSlice = Form1.sliceCount
         updateSliceList()
         Form1.PictureBox1.Invalidate()
@@ -64,7 +60,6 @@ Public Class DuplicateSlice
 
     Private Sub btnLeft_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnLeft.Click
         Dim SliceDetailSplit() As String
-        Dim newSliceDetails As String
         Form1.sliceCount = Form1.sliceCount + 1
         ReDim Preserve Form1.SliceAreas(Form1.sliceCount)
         ReDim Preserve Form1.SliceDetails(Form1.sliceCount)
@@ -78,8 +73,7 @@ Public Class DuplicateSlice
         End With
         SliceDetailSplit = Split(Form1.SliceDetails(Form1.activeSlice), "|")
         SliceDetailSplit(0) = SliceDetailSplit(0) + "_copy"
-        newSliceDetails = Join(SliceDetailSplit, "|")
-        Form1.SliceDetails(Form1.sliceCount) = newSliceDetails
+        Form1.SliceDetails(Form1.sliceCount) = Join(SliceDetailSplit, "|")
         Form1.activeSlice = Form1.sliceCount
         updateSliceList()
         Form1.PictureBox1.Invalidate()
@@ -87,7 +81,6 @@ Public Class DuplicateSlice
 
     Private Sub btnRight_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnRight.Click
         Dim SliceDetailSplit() As String
-        Dim newSliceDetails As String
         Form1.sliceCount = Form1.sliceCount + 1
         ReDim Preserve Form1.SliceAreas(Form1.sliceCount)
         ReDim Preserve Form1.SliceDetails(Form1.sliceCount)
@@ -101,8 +94,7 @@ Public Class DuplicateSlice
         End With
         SliceDetailSplit = Split(Form1.SliceDetails(Form1.activeSlice), "|")
         SliceDetailSplit(0) = SliceDetailSplit(0) + "_copy"
-        newSliceDetails = Join(SliceDetailSplit, "|")
-        Form1.SliceDetails(Form1.sliceCount) = newSliceDetails
+        Form1.SliceDetails(Form1.sliceCount) = Join(SliceDetailSplit, "|")
         Form1.activeSlice = Form1.sliceCount
         updateSliceList()
         Form1.PictureBox1.Invalidate()

@@ -84,7 +84,6 @@ Module Module1
         bmpLayout = New Bitmap(winImage.PictureBox1.Image.Width, winImage.PictureBox1.Image.Height, Imaging.PixelFormat.Format32bppArgb)
         Dim oldComposite As Image = winSlice.psdComposite.Image
         winSlice.psdComposite.Image = bmpLayout
-        Dim layerCount As Integer = Form1.imageProcessor.PSDGetLayerCount() - 1
 
         winSlice.psdTemp.Image = Nothing
         graphic = Graphics.FromImage(winSlice.psdComposite.Image)
@@ -99,7 +98,7 @@ Module Module1
                 Dim lyrName As String = Form1.imageProcessor.PSDGetLayerName(lyrNumber).Replace("\", "_").Replace("/", "_") & ".png"
                 winSlice.psdTemp.Load(tmppath & lyrNumber & "-" & lyrName)
                 winSlice.psdTemp.Update()
-                graphic.DrawImage(winSlice.psdTemp.Image, New Point(CInt(winImage.AxImageViewer1.PSDGetLayerLeft(lyrNumber)), CInt(winImage.AxImageViewer1.PSDGetLayerTop(lyrNumber))))
+                graphic.DrawImage(winSlice.psdTemp.Image, New Point(winImage.AxImageViewer1.PSDGetLayerLeft(lyrNumber), winImage.AxImageViewer1.PSDGetLayerTop(lyrNumber)))
             End If
         Next
         Form1.PictureBox1.Image = winSlice.psdComposite.Image
@@ -294,17 +293,15 @@ Module Module1
             End If
         End If
 
-        Dim tmpstr As String = ""
         Dim sliceProps() As String = Split(Form1.SliceDetails(sliceNum), "|")
         Dim layoutGF As Graphics
-        Dim imgg As Bitmap
 
         winSlice.PictureBox1.BackColor = Color.Transparent
         winSlice.PictureBox1.BackgroundImage = Nothing
 
         layoutGF = winSlice.PictureBox1.CreateGraphics
         layoutGF.Dispose()
-        winSlice.PictureBox1.Image = ImageProcessing.CropBitmap(winImage.PictureBox1.Image, CInt(Form1.SliceAreas(sliceNum).X), CInt(Form1.SliceAreas(sliceNum).Y), CInt(Form1.SliceAreas(sliceNum).Width) + 1, CInt(Form1.SliceAreas(sliceNum).Height) + 1)
+        winSlice.PictureBox1.Image = ImageProcessing.CropBitmap(winImage.PictureBox1.Image, Form1.SliceAreas(sliceNum).X, Form1.SliceAreas(sliceNum).Y, Form1.SliceAreas(sliceNum).Width + 1, Form1.SliceAreas(sliceNum).Height + 1)
 
         If sliceProps(1) = "Jpeg" Then
             ImageProcessing.SaveJpeg(slicePath(exportPath, sliceProps(0), ".jpg"), winSlice.PictureBox1.Image, CLng(sliceProps(2)))
@@ -327,8 +324,7 @@ Module Module1
         End If
 
         If sliceProps(1) = "PNG 24Bit" Then
-            imgg = winSlice.PictureBox1.Image
-            imgg.Save(slicePath(exportPath, sliceProps(0), ".png"), Imaging.ImageFormat.Png)
+            winSlice.PictureBox1.Image.Save(slicePath(exportPath, sliceProps(0), ".png"), Imaging.ImageFormat.Png)
         End If
 
         If recursive = 1 Then
@@ -566,8 +562,6 @@ Module Module1
             G.DrawRectangle(myPen, New Rectangle(72, 72, 6, 6))
         End If
 
-        Dim SelectionPen As Pen = New Pen(System.Drawing.Color.FromArgb(200, Color.Yellow), 1)
-        SelectionPen.Dispose()
         myPen.Dispose()
         G.Dispose()
 

@@ -40,8 +40,7 @@ Module Threading
                 newImagePath = Form1.appDataPath & "\temp.png"
             End If
             If spltValues(1) = "PNG 24Bit" Then
-                Dim bmpOutput As Bitmap = winSlice.PictureBox1.Image
-                bmpOutput.Save(Form1.appDataPath & "\temp.png", Imaging.ImageFormat.Png)
+                winSlice.PictureBox1.Image.Save(Form1.appDataPath & "\temp.png", Imaging.ImageFormat.Png)
                 Form1.WndSliceProperties1.lblFileSize.Text = "Size: " & FormatNumber(GetFileSize(Form1.appDataPath & "\temp.png") / 1024, 2) & " Kb"
                 newImagePath = Form1.appDataPath & "\temp.png"
             End If

@@ -140,7 +140,6 @@ Public Class wndSliceLayout
         If lstSlices.SelectedItems.Count < 2 Then
             MsgBox("You must select more than 1 slice", vbExclamation, "Web Slicer")
         End If
-        locX = 0
         locX = Form1.activeSlice
         ' Alignment needs an active slice. The loop starts at 1, so the first selected row is
         ' never moved.
@@ -155,15 +154,12 @@ Public Class wndSliceLayout
 
     Private Sub btnAlignRight_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnAlignRight.Click
         Dim LoopCnt As Integer
-        Dim fSel As String
         Dim locX As Integer
         Dim sliceIdx As Integer
         If lstSlices.SelectedItems.Count < 2 Then
             MsgBox("You must select more than 1 slice", vbExclamation, "Web Slicer")
             Exit Sub
         End If
-        fSel = lstSlices.SelectedItems(0).Text
-        sliceIdx = 0
         sliceIdx = Form1.activeSlice
         ' Right edge of the active slice. Each slice is moved so its own right edge matches: with
         ' X=10 and Width=90 the edge is 100, so a slice of width 40 gets X=60.
@@ -179,15 +175,12 @@ Public Class wndSliceLayout
 
     Private Sub btnAlignBottom_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnAlignBottom.Click
         Dim LoopCnt As Integer
-        Dim fSel As String
         Dim locY As Integer
         Dim sliceIdx As Integer
         If lstSlices.SelectedItems.Count < 2 Then
             MsgBox("You must select more than 1 slice", vbExclamation, "Web Slicer")
             Exit Sub
         End If
-        fSel = lstSlices.SelectedItems(0).Text
-        sliceIdx = 0
         sliceIdx = Form1.activeSlice
         ' Bottom edge, matched the same way using each slice's own Height.
         locY = Form1.SliceAreas(sliceIdx).Y + Form1.SliceAreas(sliceIdx).Height
@@ -202,15 +195,12 @@ Public Class wndSliceLayout
 
     Private Sub btnAlignTop_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnAlignTop.Click
         Dim LoopCnt As Integer
-        Dim fSel As String
         Dim locY As Integer
         Dim sliceIdx As Integer
         If lstSlices.SelectedItems.Count < 2 Then
             MsgBox("You must select more than 1 slice", vbExclamation, "Web Slicer")
             Exit Sub
         End If
-        fSel = lstSlices.SelectedItems(0).Text
-        sliceIdx = 0
         sliceIdx = Form1.activeSlice
         locY = Form1.SliceAreas(sliceIdx).Y
         If sliceIdx <> 0 Then
