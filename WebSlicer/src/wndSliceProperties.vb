@@ -171,7 +171,7 @@ Public Class wndSliceProperties
 
     End Sub
 
-    Private Sub numSliceCompression_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cboSliceCompression.SelectedIndexChanged
+    Private Sub cboSliceCompression_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cboSliceCompression.SelectedIndexChanged
         Try
             If Form1.activeSlice <> 0 AndAlso Me.cboSliceCompression.Text <> "" Then
                 Dim tmpSplit As String() = Split(Form1.SliceDetails(Form1.activeSlice), "|")
@@ -197,7 +197,7 @@ Public Class wndSliceProperties
 
     End Sub
 
-    Private Sub numSliceCompression_SelectedValueChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cboSliceCompression.SelectedValueChanged
+    Private Sub cboSliceCompression_SelectedValueChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cboSliceCompression.SelectedValueChanged
 
     End Sub
 
@@ -205,7 +205,7 @@ Public Class wndSliceProperties
     ''' TextUpdate fires while the user types, and SelectedIndexChanged fires when an item is picked
     ''' from the list. Both write field 2 the same way.
     ''' </summary>
-    Private Sub numSliceCompression_TextUpdate(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cboSliceCompression.TextUpdate
+    Private Sub cboSliceCompression_TextUpdate(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cboSliceCompression.TextUpdate
         Try
             If Form1.activeSlice <> 0 AndAlso Me.cboSliceCompression.Text <> "" Then
 
